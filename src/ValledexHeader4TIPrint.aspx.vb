@@ -68,7 +68,6 @@ Partial Public Class ValledexHeader4TIPrint
         Dim PrimaryKey(1) As DataColumn
         Dim GroupCode As String = ""
         Dim CharacterSet As New ArrayList
-        Dim strclntnme As String
 
         Dim StringBuilder As System.Text.StringBuilder
         Dim strClientName, strFrmStoreAdrs1, strFrmStoreAdrs2, strFrmStoreAdrs3, strFrmStorePhone As String
@@ -131,6 +130,7 @@ Partial Public Class ValledexHeader4TIPrint
             ' a header, no report is assigned to the viewer.
             If result <> "No Records" Then
 
+                strClientName = Setup.GetClientName(Con)
                 ' The first store block comes from FromStoreCode. The reply must contain a
                 ' StoreDetails element or the print stops with an exception.
                 strStatus = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", FromStoreCode)
@@ -138,7 +138,7 @@ Partial Public Class ValledexHeader4TIPrint
                     DOXmlDocument = New System.Xml.XmlDocument
                     DOXmlDocument.LoadXml(strStatus)
                 Else
-                    Throw New ApplicationException(strclntnme & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(strClientName & " - ssp_GetStoreDetails4PrintOut")
                 End If
 
                 DONode = DOXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
@@ -149,7 +149,6 @@ Partial Public Class ValledexHeader4TIPrint
                 strFrmStoreAdrs2 = DONode.Attributes.GetNamedItem("Address2").Value
                 strFrmStoreAdrs3 = DONode.Attributes.GetNamedItem("Address3").Value
                 strFrmStorePhone = DONode.Attributes.GetNamedItem("LandLine").Value
-                strClientName = Setup.GetClientName(Con)
                 strFrmStoreBrandName = DONode.Attributes.GetNamedItem("StoreBrandName").Value
                 strFrmStoreName = DONode.Attributes.GetNamedItem("StoreName").Value
                 strFrmStoreTIN = DONode.Attributes.GetNamedItem("TINNumber").Value
@@ -167,7 +166,7 @@ Partial Public Class ValledexHeader4TIPrint
                     DOXmlDocument = New System.Xml.XmlDocument
                     DOXmlDocument.LoadXml(strStatus)
                 Else
-                    Throw New ApplicationException(strclntnme & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(strClientName & " - ssp_GetStoreDetails4PrintOut")
                 End If
                 DONode = DOXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
