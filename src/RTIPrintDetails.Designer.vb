@@ -232,7 +232,7 @@ Partial Public Class RTIPrintDetails
         Me.XrTableCell13.Name = "XrTableCell13"
         Me.XrTableCell13.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrTableCell13.Size = New System.Drawing.Size(83, 23)
-        Me.XrTableCell13.Text = "BarCodeNo."
+        Me.XrTableCell13.Text = "Style"
         '
         'XrTableCell8
         '
@@ -289,7 +289,7 @@ Partial Public Class RTIPrintDetails
         Me.XrTableCell9.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrTableCell9.Size = New System.Drawing.Size(81, 23)
         Me.XrTableCell9.StylePriority.UseBorders = False
-        Me.XrTableCell9.Text = "Style"
+        Me.XrTableCell9.Text = "BarCodeNo."
         '
         'XrTableCell7
         '

@@ -56,7 +56,7 @@ Public Class PageTests
     <Fact>
     Public Sub DetailCopyPrintsEachLineWithItsAmountAndTheTotals()
         Dim page As String = PostDetailCopy(SiteClient(), DetailFields)
-        For Each text As String In {"<td>Frock</td><td>S1</td>", "<td>QA001</td><td>2</td><td>120.00</td><td>20.00</td>",
+        For Each text As String In {"<td>Product Name</td><td>Style</td><td>StoryName</td><td>Color</td><td>AgeGroup</td><td>BarCodeNo.</td>", "<td>Frock</td><td>S1</td>", "<td>QA001</td><td>2</td><td>120.00</td><td>20.00</td>",
                                     "<td>QA002</td><td>3</td><td>240.00</td><td>60.00</td>", "<td>QB001</td><td>6</td><td>60.00</td><td>30.00</td>",
                                     "<td>90001</td><td>12</td><td>30.00</td><td>30.00</td>", "<td>Total</td><td>23.00</td><td>140.00</td>"}
             Assert.Contains(text, page)
