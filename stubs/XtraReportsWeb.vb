@@ -21,14 +21,9 @@ Namespace DevExpress.XtraReports.Web
         Protected Overrides Sub RenderContents(ByVal writer As HtmlTextWriter)
             If Report Is Nothing OrElse Not Report.Visible Then Return
             Dim rows As DataRowCollection = Report.DataRows()
-            Dim all As New List(Of DataRow)
-            If rows IsNot Nothing Then
-                For Each row As DataRow In rows
-                    all.Add(row)
-                Next
-            End If
-            Dim first As DataRow = If(all.Count > 0, all(0), Nothing)
-            Dim last As DataRow = If(all.Count > 0, all(all.Count - 1), Nothing)
+            Dim all As List(Of DataRow) = If(rows Is Nothing, New List(Of DataRow), rows.Cast(Of DataRow)().ToList())
+            Dim first As DataRow = all.FirstOrDefault()
+            Dim last As DataRow = all.LastOrDefault()
             PrintBands(Of PageHeaderBand)(writer, first, all)
             PrintBands(Of GroupHeaderBand)(writer, first, all)
             If rows Is Nothing Then
