@@ -22,7 +22,7 @@ if [ "$(su postgres -c "psql -tAc \"SELECT 1 FROM pg_database WHERE datname = 'f
   PGPASSWORD=fennoren psql -q -h localhost -U fennoren -d fennoren -v ON_ERROR_STOP=1 -f src/App_Data/Schema.sql
 fi
 
-pkill -f fastcgi-mono-server4 || true
+[ -f $run/fastcgi.pid ] && kill "$(cat $run/fastcgi.pid)" 2>/dev/null || true
 [ -f $run/nginx.pid ] && kill "$(cat $run/nginx.pid)" 2>/dev/null || true
 sleep 1
 mkdir -p $run
@@ -45,6 +45,7 @@ http {
 }
 CONF
 nohup fastcgi-mono-server4 /applications=/:$root/src/ /socket=tcp:127.0.0.1:9000 > $run/fastcgi.log 2>&1 &
+echo $! > $run/fastcgi.pid
 nginx -c $run/nginx.conf
 for i in $(seq 60); do
   curl -sf "http://localhost:8080/SignIn.axd?UserName=start" >/dev/null && { echo "Serving on http://localhost:8080"; exit 0; }
