@@ -397,7 +397,7 @@ Partial Public Class RTIPrintDetails
         Me.cellTotalQty.StylePriority.UseFont = False
         Me.cellTotalQty.StylePriority.UseTextAlignment = False
         XrSummary1.FormatString = "{0:#.00}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.cellTotalQty.Summary = XrSummary1
         Me.cellTotalQty.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

@@ -2,6 +2,10 @@ Imports DevExpress.XtraReports.UI
 Public Class RTIPrintDetails
 
     Dim Amount As Double = 0
+    ' The total starts again with each group, so a report printed again does not add its lines twice.
+    Private Sub GroupHeader1_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
+        Amount = 0
+    End Sub
     Private Sub cellTotalAmount_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellTotalAmount.BeforePrint
         Try
             cellTotalAmount.Text = Format(Amount, Parameters("Precision").Value)

@@ -394,9 +394,9 @@ Partial Public Class ValledexHeader4TIPrint
                                     Dim CellQuantity As XRTableCell = New XRTableCell()
                                     CellQuantity.Width = 192
                                     CellQuantity.Font = TOutFont
-                                    CellQuantity.Text = CStr(row("Quantity"))
-                                    ' Later groups add the unformatted value to the totals and
-                                    ' show it without strPrecision.
+                                    CellQuantity.Text = Format(Val(row("Quantity")), strPrecision)
+                                    ' As in the first group, the value shown with strPrecision is
+                                    ' what the total adds.
                                     TotalGroupWiseQty += CDbl(CellQuantity.Text)
                                     CellQuantity.TextAlignment = TextAlignment.MiddleRight
                                     CellQuantity.BorderColor = System.Drawing.Color.Black
@@ -406,7 +406,7 @@ Partial Public Class ValledexHeader4TIPrint
                                     Dim CellGroupAmount As XRTableCell = New XRTableCell()
                                     CellGroupAmount.Width = 183
                                     CellGroupAmount.Font = TOutFont
-                                    CellGroupAmount.Text = CStr(row("Amount"))
+                                    CellGroupAmount.Text = Format(Val(row("Amount")), strPrecision)
                                     TotalGroupWiseAmt += CDbl(CellGroupAmount.Text)
                                     CellGroupAmount.TextAlignment = TextAlignment.MiddleRight
                                     CellGroupAmount.BorderColor = System.Drawing.Color.Black

@@ -1,7 +1,12 @@
+Imports System.IO
 Imports System.Net.Http
+Imports System.Reflection
+Imports System.Web.UI
+Imports DevExpress.XtraReports.UI
+Imports DevExpress.XtraReports.Web
 Imports Fennoren.Web.Help
 
-''' <summary>Both print pages over HTTP, on the site that .ci/run starts, with the data of TestData.</summary>
+''' <summary>Both print pages over HTTP, on the site that .ci/run starts, with the data of TestData; the detail report printed twice by its viewer.</summary>
 Public Class PageTests
 
     Public Sub New()
@@ -13,7 +18,7 @@ Public Class PageTests
         Dim page As String = GetHeaderCopy(SiteClient(), 7)
         For Each text As String In {"Kidz Corner", "12 Mill Road,", "Block A,", "Kochi: 682001", "Phone : 0471-555123,", "TIN Number : TIN111,DL Number  : DL111",
                                     "<td>MG Road Store</td>", "5 MG Road,", "Pincode: 695001", "Transfer In Copy", ": TI7", " Date : 01/12/2026",
-                                    ": Central Warehouse", "<td>QA</td><td>5.00</td><td>150.50</td>", "<td>QB</td><td>6</td><td>30</td>",
+                                    ": Central Warehouse", "<td>QA</td><td>5.00</td><td>150.50</td>", "<td>QB</td><td>6.00</td><td>30.00</td>",
                                     "<td>Total</td><td>11</td><td>180.50</td>", "Rupees One Hundred Eighty and Paise Fifty Only",
                                     "Remarks :<br />Handle with care", "Thank you", "For  MG Road Store"}
             Assert.Contains(text, page)
@@ -60,6 +65,28 @@ Public Class PageTests
                                     "<td>QA002</td><td>3</td><td>240.00</td><td>60.00</td>", "<td>QB001</td><td>6</td><td>60.00</td><td>30.00</td>",
                                     "<td>90001</td><td>12</td><td>30.00</td><td>30.00</td>", "<td>Total</td><td>23.00</td><td>140.00</td>"}
             Assert.Contains(text, page)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DetailCopyPrintedAgainKeepsItsTotal()
+        Dim report As New RTIPrintDetails()
+        Dim ds As New DataSet()
+        ds.ReadXml(New StringReader("<Lines><ProductDetail><PurchaseUnit>12</PurchaseUnit><Quantity>6</Quantity><MRP>120</MRP></ProductDetail></Lines>"))
+        report.DataSource = ds
+        report.DataMember = "ProductDetail"
+        For Each binding As String() In {({"cellPUnit", "PurchaseUnit"}), ({"CellQty", "Quantity"}), ({"cellMRP", "MRP"})}
+            Dim cell As XRControl = CType(GetType(RTIPrintDetails).GetProperty(binding(0), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(report), XRControl)
+            cell.DataBindings.Add("Text", ds, "ProductDetail." & binding(1))
+        Next
+        report.Parameters("Precision").Value = "0.00"
+        ' Without an encoder set, Mono's HtmlEncode loads the web configuration in place of App.config.
+        System.Web.Util.HttpEncoder.Current = New System.Web.Util.HttpEncoder()
+        Dim viewer As New ReportViewer With {.Report = report}
+        For Each print As Integer In {1, 2}
+            Dim text As New StringWriter()
+            viewer.RenderControl(New HtmlTextWriter(text))
+            Assert.Contains("<td>Total</td><td></td><td>60.00</td>", text.ToString())
         Next
     End Sub
 
