@@ -59,7 +59,7 @@ Partial Public Class ValledexDetails4TIPrint
 
         BillDate = CStr(Me.ViewState("BillDate"))
         BillNumber = CStr(Me.ViewState("BillNumber"))
-        Dim SalesSeries As String = CStr(Me.ViewState("TransferInSeries"))
+        Dim TransferInSeries As String = CStr(Me.ViewState("TransferInSeries"))
         Dim StoreCode As Object = Me.ViewState("StoreCode")
         Dim FromStore As String = CStr(Me.ViewState("FromStore"))
         Dim PrintType As String = CStr(Me.ViewState("PrintType"))
@@ -75,7 +75,7 @@ Partial Public Class ValledexDetails4TIPrint
         Precision4Qty = GetOptionValue(19, 38, StoreCode, Con)
         PrecisionValue4Qty = GetPrecision4FormatFnc(CInt(Precision4Qty))
 
-        LoadBillPrint(BillDate, CInt(BillNumber), SalesSeries, StoreCode, FromStore)
+        LoadBillPrint(BillDate, CInt(BillNumber), TransferInSeries, StoreCode, FromStore)
     End Sub
 
 #End Region
@@ -96,7 +96,7 @@ Partial Public Class ValledexDetails4TIPrint
         Dim strSQL As String = ""
         Dim ProductDetails As String
         Dim ds As DataSet
-        Dim PackagedList As Hashtable
+        Dim SelectionCriteria As Hashtable
 
         Dim DefaultEditingStatus As Boolean
 
@@ -114,12 +114,12 @@ Partial Public Class ValledexDetails4TIPrint
             ' The series and number are joined with no separator, e.g. series "TI" and number 25
             ' give "TI25".
             TransactionID = TransactionSeries & TransactionNumber
-            PackagedList = New Hashtable
-            PackagedList.Add("gDate", TransactionDate)
-            PackagedList.Add("gNumber", TransactionNumber)
-            PackagedList.Add("SCode", StoreCode)
-            PackagedList.Add("FSCode", FromStoreCode)
-            ProductDetails = GetTransferInCopyDetail4Print(Con, PackagedList, 0, "0.00")
+            SelectionCriteria = New Hashtable
+            SelectionCriteria.Add("gDate", TransactionDate)
+            SelectionCriteria.Add("gNumber", TransactionNumber)
+            SelectionCriteria.Add("SCode", StoreCode)
+            SelectionCriteria.Add("FSCode", FromStoreCode)
+            ProductDetails = GetTransferInCopyDetail4Print(Con, SelectionCriteria, 0, "0.00")
 
             '---------Start-----------
             objRTI = New RTIPrintDetails()

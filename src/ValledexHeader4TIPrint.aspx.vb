@@ -82,9 +82,9 @@ Partial Public Class ValledexHeader4TIPrint
         Dim result As String
         Dim XmlHeader As System.Xml.XmlDocument
         Dim RecordNode As System.Xml.XmlNode
-        Dim strStatus As String
-        Dim DOXmlDocument As System.Xml.XmlDocument
-        Dim DONode As System.Xml.XmlNode
+        Dim strStoreDetails As String
+        Dim StoreXmlDocument As System.Xml.XmlDocument
+        Dim StoreNode As System.Xml.XmlNode
         Dim DS4Print As DataSet
         Dim drPrintDetails As DataRow
         Dim result4Copy4Print As String
@@ -93,7 +93,7 @@ Partial Public Class ValledexHeader4TIPrint
         Dim TotalGroupWiseQty As Double = 0.0
         Dim sr As IO.StringReader
         Dim strTOutFooter As String
-        Dim optionParameter As Option4Store
+        Dim storeFooter As Option4Store
 
         Try
             Con = Helper.GetConnection
@@ -104,7 +104,7 @@ Partial Public Class ValledexHeader4TIPrint
             End If
             ' Series and number are joined to form the displayed number. For example, series "TI"
             ' and number 125 give "TI125".
-            Dim Barcode As String = TransactionSeries & CStr(TransactionNumber)
+            Dim TransactionID As String = TransactionSeries & CStr(TransactionNumber)
 
             headerSelectionCriteria = New Hashtable
             headerSelectionCriteria.Add("fDate", TransactionDate)
@@ -133,69 +133,69 @@ Partial Public Class ValledexHeader4TIPrint
                 strClientName = Setup.GetClientName(Con)
                 ' The first store block comes from FromStoreCode. The reply must contain a
                 ' StoreDetails element or the print stops with an exception.
-                strStatus = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", FromStoreCode)
-                If strStatus.Contains("<StoreDetails>") Then
-                    DOXmlDocument = New System.Xml.XmlDocument
-                    DOXmlDocument.LoadXml(strStatus)
+                strStoreDetails = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", FromStoreCode)
+                If strStoreDetails.Contains("<StoreDetails>") Then
+                    StoreXmlDocument = New System.Xml.XmlDocument
+                    StoreXmlDocument.LoadXml(strStoreDetails)
                 Else
                     Throw New ApplicationException(strClientName & " - ssp_GetStoreDetails4PrintOut")
                 End If
 
-                DONode = DOXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+                StoreNode = StoreXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
                 ' GetNamedItem returns Nothing for a missing attribute, so every attribute read
                 ' here must be present in the Store node.
-                strFrmStoreAdrs1 = DONode.Attributes.GetNamedItem("Address1").Value
-                strFrmStoreAdrs2 = DONode.Attributes.GetNamedItem("Address2").Value
-                strFrmStoreAdrs3 = DONode.Attributes.GetNamedItem("Address3").Value
-                strFrmStorePhone = DONode.Attributes.GetNamedItem("LandLine").Value
-                strFrmStoreBrandName = DONode.Attributes.GetNamedItem("StoreBrandName").Value
-                strFrmStoreName = DONode.Attributes.GetNamedItem("StoreName").Value
-                strFrmStoreTIN = DONode.Attributes.GetNamedItem("TINNumber").Value
-                strFrmStoreDL = DONode.Attributes.GetNamedItem("DLNumber").Value
-                strFrmCity = DONode.Attributes.GetNamedItem("CityName").Value
-                strFrmPincode = DONode.Attributes.GetNamedItem("Pincode").Value
-                strPrecision = Helper.GetPrecision4FormatFnc(CInt(DONode.Attributes.GetNamedItem("Precision").Value))
+                strFrmStoreAdrs1 = StoreNode.Attributes.GetNamedItem("Address1").Value
+                strFrmStoreAdrs2 = StoreNode.Attributes.GetNamedItem("Address2").Value
+                strFrmStoreAdrs3 = StoreNode.Attributes.GetNamedItem("Address3").Value
+                strFrmStorePhone = StoreNode.Attributes.GetNamedItem("LandLine").Value
+                strFrmStoreBrandName = StoreNode.Attributes.GetNamedItem("StoreBrandName").Value
+                strFrmStoreName = StoreNode.Attributes.GetNamedItem("StoreName").Value
+                strFrmStoreTIN = StoreNode.Attributes.GetNamedItem("TINNumber").Value
+                strFrmStoreDL = StoreNode.Attributes.GetNamedItem("DLNumber").Value
+                strFrmCity = StoreNode.Attributes.GetNamedItem("CityName").Value
+                strFrmPincode = StoreNode.Attributes.GetNamedItem("Pincode").Value
+                strPrecision = Helper.GetPrecision4FormatFnc(CInt(StoreNode.Attributes.GetNamedItem("Precision").Value))
                 strQtyPrecision = Helper.GetPrecision4XtraReportQty(Con, False, FromStoreCode, False, Nothing, False, Nothing)
 
                 ' The second store block comes from StoreCode. The same document and node
                 ' variables are reused, so the first store's values must be copied out before this
                 ' point.
-                strStatus = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
-                If strStatus.Contains("<StoreDetails>") Then
-                    DOXmlDocument = New System.Xml.XmlDocument
-                    DOXmlDocument.LoadXml(strStatus)
+                strStoreDetails = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
+                If strStoreDetails.Contains("<StoreDetails>") Then
+                    StoreXmlDocument = New System.Xml.XmlDocument
+                    StoreXmlDocument.LoadXml(strStoreDetails)
                 Else
                     Throw New ApplicationException(strClientName & " - ssp_GetStoreDetails4PrintOut")
                 End If
-                DONode = DOXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+                StoreNode = StoreXmlDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
-                strToStoreAdrs1 = DONode.Attributes.GetNamedItem("Address1").Value
-                strToStoreAdrs2 = DONode.Attributes.GetNamedItem("Address2").Value
-                strToStoreAdrs3 = DONode.Attributes.GetNamedItem("Address3").Value
-                strToStoreName = DONode.Attributes.GetNamedItem("StoreName").Value
-                strToStoreTIN = DONode.Attributes.GetNamedItem("TINNumber").Value
-                strToStoreDL = DONode.Attributes.GetNamedItem("DLNumber").Value
-                strToStorePhone = DONode.Attributes.GetNamedItem("LandLine").Value
-                strToStoreBrandName = DONode.Attributes.GetNamedItem("StoreBrandName").Value
-                strToCity = DONode.Attributes.GetNamedItem("CityName").Value
-                strToPincode = DONode.Attributes.GetNamedItem("Pincode").Value
+                strToStoreAdrs1 = StoreNode.Attributes.GetNamedItem("Address1").Value
+                strToStoreAdrs2 = StoreNode.Attributes.GetNamedItem("Address2").Value
+                strToStoreAdrs3 = StoreNode.Attributes.GetNamedItem("Address3").Value
+                strToStoreName = StoreNode.Attributes.GetNamedItem("StoreName").Value
+                strToStoreTIN = StoreNode.Attributes.GetNamedItem("TINNumber").Value
+                strToStoreDL = StoreNode.Attributes.GetNamedItem("DLNumber").Value
+                strToStorePhone = StoreNode.Attributes.GetNamedItem("LandLine").Value
+                strToStoreBrandName = StoreNode.Attributes.GetNamedItem("StoreBrandName").Value
+                strToCity = StoreNode.Attributes.GetNamedItem("CityName").Value
+                strToPincode = StoreNode.Attributes.GetNamedItem("Pincode").Value
 
                 XmlHeader = New System.Xml.XmlDocument
                 XmlHeader.LoadXml(result)
                 RecordNode = XmlHeader.DocumentElement.SelectSingleNode("//TransferInCopy/TransferIn")
 
-                Dim HeaderQuery As New OptionParameter("OptionGroupID=1 and ParameterKey='TOutFooterMsg'", Con)
-                strTOutFooter = HeaderQuery.ParameterValue
+                Dim FooterParameter As New OptionParameter("OptionGroupID=1 and ParameterKey='TOutFooterMsg'", Con)
+                strTOutFooter = FooterParameter.ParameterValue
 
                 ' A store-specific footer for FromStoreCode overrides the global one. If that
                 ' store has no entry, the not-found exception is swallowed and the global message
                 ' stays.
-                If HeaderQuery.IsStoreSpecific = True Then
+                If FooterParameter.IsStoreSpecific = True Then
                     Try
                         ' Val turns a non-numeric store code into 0 rather than failing.
-                        optionParameter = New Option4Store("OptionGroupID=1 AND ParameterID=" & HeaderQuery.ParameterID & " AND StoreCode=" & CLng(Val(CStr(FromStoreCode))), Con)
-                        strTOutFooter = optionParameter.StoreSpecificValue
+                        storeFooter = New Option4Store("OptionGroupID=1 AND ParameterID=" & FooterParameter.ParameterID & " AND StoreCode=" & CLng(Val(CStr(FromStoreCode))), Con)
+                        strTOutFooter = storeFooter.StoreSpecificValue
                     Catch ex As Fennoren.Shopaid.Option4StoreNotFoundException
                     End Try
                 End If
@@ -285,7 +285,7 @@ Partial Public Class ValledexHeader4TIPrint
                         PrintHeader.CellHead.Text = " Transferout Copy  Cancelled"
                     End If
 
-                    PrintHeader.lblTONo.Text = ": " & Barcode
+                    PrintHeader.lblTONo.Text = ": " & TransactionID
                     PrintHeader.lblTODate.Text = " Date : " & RecordNode.Attributes.GetNamedItem("TransferInDate").Value
                     PrintHeader.lblFrmStore.Text = ": " & strFrmStoreName
 
@@ -318,14 +318,14 @@ Partial Public Class ValledexHeader4TIPrint
                     tblGroups.Columns.Add(New DataColumn("Amount", GetType(System.Decimal)))
                     PrimaryKey(0) = tblGroups.Columns("Group")
                     tblGroups.PrimaryKey = PrimaryKey
-                    Dim charactersArray As New System.Text.RegularExpressions.Regex("^[a-zA-Z'.]{1,2}$")
+                    Dim GroupKeyPattern As New System.Text.RegularExpressions.Regex("^[a-zA-Z'.]{1,2}$")
 
                     For Each drPrintDetails In DS4Print.Tables(0).Rows
                         If drPrintDetails("BarCodeNo").ToString.Length >= 2 Then
                             ' Only lines whose first two barcode characters are both letters, an
                             ' apostrophe or a dot get grouped. Other lines, and barcodes shorter
                             ' than two characters, add nothing to the group rows or to the totals.
-                            If charactersArray.IsMatch(drPrintDetails("BarCodeNo").ToString.Substring(0, 2)) Then
+                            If GroupKeyPattern.IsMatch(drPrintDetails("BarCodeNo").ToString.Substring(0, 2)) Then
                                 ' The first two barcode characters are the group key. The primary
                                 ' key on Group lets Find locate an existing group; adding a second
                                 ' row with the same key would raise a constraint error.
@@ -438,9 +438,9 @@ Partial Public Class ValledexHeader4TIPrint
 
 
                 If strToStoreBrandName IsNot Nothing AndAlso strToStoreBrandName <> "" Then
-                    ' DONode now holds the StoreCode store's node, so this reads the same brand
+                    ' StoreNode now holds the StoreCode store's node, so this reads the same brand
                     ' name as strToStoreBrandName.
-                    PrintHeader.lblSetUpName.Text = "For  " + DONode.Attributes.GetNamedItem("StoreBrandName").Value
+                    PrintHeader.lblSetUpName.Text = "For  " + StoreNode.Attributes.GetNamedItem("StoreBrandName").Value
 
                 Else
                     PrintHeader.lblSetUpName.Text = "For  " + strToStoreName
