@@ -81,19 +81,8 @@ Partial Public Class ValledexDetails4TIPrint
 #End Region
 
 
-    Dim Precision As String
-    Dim RTIDetail As RTIPrintDetails
-
-
-
     Public Sub LoadBillPrint(ByVal TransactionDate As String, ByVal TransactionNumber As Integer, ByVal TransactionSeries As String, ByVal StoreCode As Object, ByVal FromStoreCode As Object)
 
-        Dim TotalAmountList As New ArrayList
-        Dim TotalQty As Double = 0
-        Dim PrimaryColumnList As New ArrayList
-        Dim PrimaryKeys(1) As DataColumn
-        Dim DetailList As New ArrayList
-        Dim strSQL As String = ""
         Dim ProductDetails As String
         Dim ds As DataSet
         Dim SelectionCriteria As Hashtable

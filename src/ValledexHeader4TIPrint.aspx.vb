@@ -13,7 +13,6 @@ Partial Public Class ValledexHeader4TIPrint
     Private PrecisionvalueQty As String
     Private Precision4Amt As String
     Private PrecisionvalueAmt As String
-    Private RTIHeader As RTIPrintHeader
     Private Type As String
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -64,19 +63,14 @@ Partial Public Class ValledexHeader4TIPrint
     End Sub
     Sub LoadBillPrint(ByVal TransactionDate As String, ByVal TransactionNumber As Integer, ByVal TransactionSeries As String, ByVal StoreCode As Object, ByVal FromStoreCode As Object)
 
-        Dim arr As New ArrayList
         Dim PrimaryKey(1) As DataColumn
-        Dim GroupCode As String = ""
-        Dim CharacterSet As New ArrayList
 
-        Dim StringBuilder As System.Text.StringBuilder
         Dim strClientName, strFrmStoreAdrs1, strFrmStoreAdrs2, strFrmStoreAdrs3, strFrmStorePhone As String
         Dim strFrmCity, strFrmStoreTIN, strFrmStoreDL, strFrmStoreBrandName, strFrmStoreName As String
         Dim strToStoreAdrs1, strToStoreAdrs2, strToStoreAdrs3, strToStorePhone As String
         Dim strToCity, strToStoreTIN, strToStoreDL, strToStoreBrandName, strToStoreName As String
         Dim strFrmPincode, strToPincode, strPrecision As String
         Dim strQtyPrecision As String
-        Dim t As Double = 0
         Dim row As DataRow
         Dim headerSelectionCriteria As Hashtable
         Dim result As String
@@ -239,7 +233,6 @@ Partial Public Class ValledexHeader4TIPrint
                 If strFrmStoreDL <> "" Then
                     PrintHeader.lblFrmStoreTIN.Text &= Trim("DL Number  : " & strFrmStoreDL)
                 End If
-                StringBuilder = New System.Text.StringBuilder
                 If strToStoreBrandName <> "" Then
                     PrintHeader.lblToStoreName.Text = strToStoreBrandName
                 Else
