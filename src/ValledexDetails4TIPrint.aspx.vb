@@ -110,7 +110,6 @@ Partial Public Class ValledexDetails4TIPrint
             SelectionCriteria.Add("FSCode", FromStoreCode)
             ProductDetails = GetTransferInCopyDetail4Print(Con, SelectionCriteria, 0, "0.00")
 
-            '---------Start-----------
             objRTI = New RTIPrintDetails()
             ds = New DataSet("ProductDetail")
             Dim sr As StringReader = New StringReader(ProductDetails)

@@ -98,7 +98,7 @@ Partial Public Class ValledexHeader4TIPrint
             End If
             ' Series and number are joined to form the displayed number. For example, series "TI"
             ' and number 125 give "TI125".
-            Dim TransactionID As String = TransactionSeries & CStr(TransactionNumber)
+            Dim TransactionID As String = TransactionSeries & TransactionNumber
 
             headerSelectionCriteria = New Hashtable
             headerSelectionCriteria.Add("fDate", TransactionDate)
@@ -349,7 +349,6 @@ Partial Public Class ValledexHeader4TIPrint
                     If tblGroups.Rows.Count > 0 Then
                         For iCount As Integer = 0 To tblGroups.Rows.Count - 1
                             row = tblGroups.Rows(iCount)
-                            '-----To print Minimum No Of Lines as SrNo
                             Select Case iCount + 1
                                 ' The first group goes into the cells already laid out in the
                                 ' report. Every later group is appended as a new table row.
